@@ -7,6 +7,436 @@ Partial Public Class EmployeeDataDataSet
     Partial Public Class tblEmployeeDataTable
         Inherits Global.System.Data.TypedTableBase(Of tblEmployeeRow)
         
+        Private columnEmployeeNumber As Global.System.Data.DataColumn
+        
+        Private columnDepartment As Global.System.Data.DataColumn
+        
+        Private columnFirstName As Global.System.Data.DataColumn
+        
+        Private columnMiddleName As Global.System.Data.DataColumn
+        
+        Private columnLastName As Global.System.Data.DataColumn
+        
+        Private columnBirthDate As Global.System.Data.DataColumn
+        
+        Private columnAge As Global.System.Data.DataColumn
+        
+        Private columnPAddress As Global.System.Data.DataColumn
+        
+        Private columnCitizenShip As Global.System.Data.DataColumn
+        
+        Private columnContactNumber As Global.System.Data.DataColumn
+        
+        Private columnPlaceOfBirth As Global.System.Data.DataColumn
+        
+        Private columnHeight As Global.System.Data.DataColumn
+        
+        Private columnWeight As Global.System.Data.DataColumn
+        
+        Private columnBloodType As Global.System.Data.DataColumn
+        
+        Private columnGender As Global.System.Data.DataColumn
+        
+        Private columnSTATUSL As Global.System.Data.DataColumn
+        
+        Private columnEmailAddress As Global.System.Data.DataColumn
+        
+        Private _columnPag_IBIGIDNumber As Global.System.Data.DataColumn
+        
+        Private columnGSISID As Global.System.Data.DataColumn
+        
+        Private columnPhilHealth As Global.System.Data.DataColumn
+        
+        Private columnSSS As Global.System.Data.DataColumn
+        
+        Private columnTIN As Global.System.Data.DataColumn
+        
+        Private columnEmployeeStatus As Global.System.Data.DataColumn
+        
+        Private columnSecFirstName As Global.System.Data.DataColumn
+        
+        Private columnSecNameExtension As Global.System.Data.DataColumn
+        
+        Private columnSecMiddleName As Global.System.Data.DataColumn
+        
+        Private columnSecLastName As Global.System.Data.DataColumn
+        
+        Private columnSecBirthdate As Global.System.Data.DataColumn
+        
+        Private columnSecOccupation As Global.System.Data.DataColumn
+        
+        Private columnSecContactNumber As Global.System.Data.DataColumn
+        
+        Private columnMoFirstName As Global.System.Data.DataColumn
+        
+        Private columnMoMiddleName As Global.System.Data.DataColumn
+        
+        Private columnMoLastName As Global.System.Data.DataColumn
+        
+        Private columnMoOccupation As Global.System.Data.DataColumn
+        
+        Private columnFaFirstName As Global.System.Data.DataColumn
+        
+        Private columnFaNameExtension As Global.System.Data.DataColumn
+        
+        Private columnFaMiddleName As Global.System.Data.DataColumn
+        
+        Private columnFaLastName As Global.System.Data.DataColumn
+        
+        Private columnFaOccupation As Global.System.Data.DataColumn
+        
+        Private columnElementary As Global.System.Data.DataColumn
+        
+        Private columnHighSchool As Global.System.Data.DataColumn
+        
+        Private columnCollege As Global.System.Data.DataColumn
+        
+        Private columnVocationalTradeCourse As Global.System.Data.DataColumn
+        
+        Private columnDegreeCourse As Global.System.Data.DataColumn
+        
+        Private columnDegreeCourse1 As Global.System.Data.DataColumn
+        
+        Private columnDegreeCourse2 As Global.System.Data.DataColumn
+        
+        Private columnDegreeCourse3 As Global.System.Data.DataColumn
+        
+        Private columnDegreeCourse4 As Global.System.Data.DataColumn
+        
+        Private columnElementaryYearGrad As Global.System.Data.DataColumn
+        
+        Private columnHighSchoolYearGrad As Global.System.Data.DataColumn
+        
+        Private columnCollegeYearGrad As Global.System.Data.DataColumn
+        
+        Private columnVocationalTradeCourseYearGrad As Global.System.Data.DataColumn
+        
+        Private columnDegreeCourseYearGrad As Global.System.Data.DataColumn
+        
+        Private columnDegreeCourse1YearGrad As Global.System.Data.DataColumn
+        
+        Private columnDegreeCourse2YearGrad As Global.System.Data.DataColumn
+        
+        Private columnDegreeCourse3YearGrad As Global.System.Data.DataColumn
+        
+        Private columnDegreeCourse4YearGrad As Global.System.Data.DataColumn
+        
+        Private columnChildName1 As Global.System.Data.DataColumn
+        
+        Private columnChildName2 As Global.System.Data.DataColumn
+        
+        Private columnChildName3 As Global.System.Data.DataColumn
+        
+        Private columnChildName4 As Global.System.Data.DataColumn
+        
+        Private columnChildName5 As Global.System.Data.DataColumn
+        
+        Private columnChildName6 As Global.System.Data.DataColumn
+        
+        Private columnChildName7 As Global.System.Data.DataColumn
+        
+        Private columnChildName8 As Global.System.Data.DataColumn
+        
+        Private columnChildName9 As Global.System.Data.DataColumn
+        
+        Private columnChildName10 As Global.System.Data.DataColumn
+        
+        Private columnChildName1Age As Global.System.Data.DataColumn
+        
+        Private columnChildName2Age As Global.System.Data.DataColumn
+        
+        Private columnChildName3Age As Global.System.Data.DataColumn
+        
+        Private columnChildName4Age As Global.System.Data.DataColumn
+        
+        Private columnChildName5Age As Global.System.Data.DataColumn
+        
+        Private columnChildName6Age As Global.System.Data.DataColumn
+        
+        Private columnChildName7Age As Global.System.Data.DataColumn
+        
+        Private columnChildName8Age As Global.System.Data.DataColumn
+        
+        Private columnChildName9Age As Global.System.Data.DataColumn
+        
+        Private columnChildName10Age As Global.System.Data.DataColumn
+        
+        Private columntblPhoto As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblEmployee"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DepartmentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDepartment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BirthDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBirthDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AgeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PAddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CitizenShipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCitizenShip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ContactNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnContactNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PlaceOfBirthColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPlaceOfBirth
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HeightColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHeight
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property WeightColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWeight
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BloodTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBloodType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GenderColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGender
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property STATUSLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSTATUSL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property EmailAddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmailAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Pag_IBIGIDNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnPag_IBIGIDNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GSISIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGSISID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PhilHealthColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPhilHealth
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SSSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSSS
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TINColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTIN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property EmployeeStatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmployeeStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SecFirstNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSecFirstName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SecNameExtensionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSecNameExtension
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SecMiddleNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSecMiddleName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SecLastNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSecLastName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SecBirthdateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSecBirthdate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SecOccupationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSecOccupation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SecContactNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSecContactNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MoFirstNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMoFirstName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MoMiddleNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMoMiddleName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MoLastNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMoLastName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MoOccupationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMoOccupation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FaFirstNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFaFirstName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FaNameExtensionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFaNameExtension
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FaMiddleNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFaMiddleName
+            End Get
+        End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property FaLastNameColumn() As Global.System.Data.DataColumn
@@ -561,6 +991,257 @@ Partial Public Class EmployeeDataDataSet
             Me.columntblPhoto = MyBase.Columns("tblPhoto")
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnEmployeeNumber = New Global.System.Data.DataColumn("EmployeeNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmployeeNumber)
+            Me.columnDepartment = New Global.System.Data.DataColumn("Department", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDepartment)
+            Me.columnFirstName = New Global.System.Data.DataColumn("FirstName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFirstName)
+            Me.columnMiddleName = New Global.System.Data.DataColumn("MiddleName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMiddleName)
+            Me.columnLastName = New Global.System.Data.DataColumn("LastName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastName)
+            Me.columnBirthDate = New Global.System.Data.DataColumn("BirthDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBirthDate)
+            Me.columnAge = New Global.System.Data.DataColumn("Age", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAge)
+            Me.columnPAddress = New Global.System.Data.DataColumn("PAddress", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPAddress)
+            Me.columnCitizenShip = New Global.System.Data.DataColumn("CitizenShip", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCitizenShip)
+            Me.columnContactNumber = New Global.System.Data.DataColumn("ContactNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnContactNumber)
+            Me.columnPlaceOfBirth = New Global.System.Data.DataColumn("PlaceOfBirth", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPlaceOfBirth)
+            Me.columnHeight = New Global.System.Data.DataColumn("Height", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHeight)
+            Me.columnWeight = New Global.System.Data.DataColumn("Weight", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight)
+            Me.columnBloodType = New Global.System.Data.DataColumn("BloodType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBloodType)
+            Me.columnGender = New Global.System.Data.DataColumn("Gender", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGender)
+            Me.columnSTATUSL = New Global.System.Data.DataColumn("STATUSL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSTATUSL)
+            Me.columnEmailAddress = New Global.System.Data.DataColumn("EmailAddress", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmailAddress)
+            Me._columnPag_IBIGIDNumber = New Global.System.Data.DataColumn("Pag-IBIGIDNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._columnPag_IBIGIDNumber)
+            Me.columnGSISID = New Global.System.Data.DataColumn("GSISID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGSISID)
+            Me.columnPhilHealth = New Global.System.Data.DataColumn("PhilHealth", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPhilHealth)
+            Me.columnSSS = New Global.System.Data.DataColumn("SSS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSSS)
+            Me.columnTIN = New Global.System.Data.DataColumn("TIN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTIN)
+            Me.columnEmployeeStatus = New Global.System.Data.DataColumn("EmployeeStatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmployeeStatus)
+            Me.columnSecFirstName = New Global.System.Data.DataColumn("SecFirstName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSecFirstName)
+            Me.columnSecNameExtension = New Global.System.Data.DataColumn("SecNameExtension", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSecNameExtension)
+            Me.columnSecMiddleName = New Global.System.Data.DataColumn("SecMiddleName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSecMiddleName)
+            Me.columnSecLastName = New Global.System.Data.DataColumn("SecLastName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSecLastName)
+            Me.columnSecBirthdate = New Global.System.Data.DataColumn("SecBirthdate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSecBirthdate)
+            Me.columnSecOccupation = New Global.System.Data.DataColumn("SecOccupation", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSecOccupation)
+            Me.columnSecContactNumber = New Global.System.Data.DataColumn("SecContactNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSecContactNumber)
+            Me.columnMoFirstName = New Global.System.Data.DataColumn("MoFirstName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoFirstName)
+            Me.columnMoMiddleName = New Global.System.Data.DataColumn("MoMiddleName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoMiddleName)
+            Me.columnMoLastName = New Global.System.Data.DataColumn("MoLastName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoLastName)
+            Me.columnMoOccupation = New Global.System.Data.DataColumn("MoOccupation", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoOccupation)
+            Me.columnFaFirstName = New Global.System.Data.DataColumn("FaFirstName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFaFirstName)
+            Me.columnFaNameExtension = New Global.System.Data.DataColumn("FaNameExtension", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFaNameExtension)
+            Me.columnFaMiddleName = New Global.System.Data.DataColumn("FaMiddleName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFaMiddleName)
+            Me.columnFaLastName = New Global.System.Data.DataColumn("FaLastName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFaLastName)
+            Me.columnFaOccupation = New Global.System.Data.DataColumn("FaOccupation", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFaOccupation)
+            Me.columnElementary = New Global.System.Data.DataColumn("Elementary", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnElementary)
+            Me.columnHighSchool = New Global.System.Data.DataColumn("HighSchool", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHighSchool)
+            Me.columnCollege = New Global.System.Data.DataColumn("College", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCollege)
+            Me.columnVocationalTradeCourse = New Global.System.Data.DataColumn("VocationalTradeCourse", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVocationalTradeCourse)
+            Me.columnDegreeCourse = New Global.System.Data.DataColumn("DegreeCourse", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDegreeCourse)
+            Me.columnDegreeCourse1 = New Global.System.Data.DataColumn("DegreeCourse1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDegreeCourse1)
+            Me.columnDegreeCourse2 = New Global.System.Data.DataColumn("DegreeCourse2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDegreeCourse2)
+            Me.columnDegreeCourse3 = New Global.System.Data.DataColumn("DegreeCourse3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDegreeCourse3)
+            Me.columnDegreeCourse4 = New Global.System.Data.DataColumn("DegreeCourse4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDegreeCourse4)
+            Me.columnElementaryYearGrad = New Global.System.Data.DataColumn("ElementaryYearGrad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnElementaryYearGrad)
+            Me.columnHighSchoolYearGrad = New Global.System.Data.DataColumn("HighSchoolYearGrad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHighSchoolYearGrad)
+            Me.columnCollegeYearGrad = New Global.System.Data.DataColumn("CollegeYearGrad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCollegeYearGrad)
+            Me.columnVocationalTradeCourseYearGrad = New Global.System.Data.DataColumn("VocationalTradeCourseYearGrad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVocationalTradeCourseYearGrad)
+            Me.columnDegreeCourseYearGrad = New Global.System.Data.DataColumn("DegreeCourseYearGrad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDegreeCourseYearGrad)
+            Me.columnDegreeCourse1YearGrad = New Global.System.Data.DataColumn("DegreeCourse1YearGrad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDegreeCourse1YearGrad)
+            Me.columnDegreeCourse2YearGrad = New Global.System.Data.DataColumn("DegreeCourse2YearGrad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDegreeCourse2YearGrad)
+            Me.columnDegreeCourse3YearGrad = New Global.System.Data.DataColumn("DegreeCourse3YearGrad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDegreeCourse3YearGrad)
+            Me.columnDegreeCourse4YearGrad = New Global.System.Data.DataColumn("DegreeCourse4YearGrad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDegreeCourse4YearGrad)
+            Me.columnChildName1 = New Global.System.Data.DataColumn("ChildName1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName1)
+            Me.columnChildName2 = New Global.System.Data.DataColumn("ChildName2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName2)
+            Me.columnChildName3 = New Global.System.Data.DataColumn("ChildName3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName3)
+            Me.columnChildName4 = New Global.System.Data.DataColumn("ChildName4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName4)
+            Me.columnChildName5 = New Global.System.Data.DataColumn("ChildName5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName5)
+            Me.columnChildName6 = New Global.System.Data.DataColumn("ChildName6", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName6)
+            Me.columnChildName7 = New Global.System.Data.DataColumn("ChildName7", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName7)
+            Me.columnChildName8 = New Global.System.Data.DataColumn("ChildName8", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName8)
+            Me.columnChildName9 = New Global.System.Data.DataColumn("ChildName9", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName9)
+            Me.columnChildName10 = New Global.System.Data.DataColumn("ChildName10", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName10)
+            Me.columnChildName1Age = New Global.System.Data.DataColumn("ChildName1Age", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName1Age)
+            Me.columnChildName2Age = New Global.System.Data.DataColumn("ChildName2Age", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName2Age)
+            Me.columnChildName3Age = New Global.System.Data.DataColumn("ChildName3Age", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName3Age)
+            Me.columnChildName4Age = New Global.System.Data.DataColumn("ChildName4Age", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName4Age)
+            Me.columnChildName5Age = New Global.System.Data.DataColumn("ChildName5Age", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName5Age)
+            Me.columnChildName6Age = New Global.System.Data.DataColumn("ChildName6Age", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName6Age)
+            Me.columnChildName7Age = New Global.System.Data.DataColumn("ChildName7Age", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName7Age)
+            Me.columnChildName8Age = New Global.System.Data.DataColumn("ChildName8Age", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName8Age)
+            Me.columnChildName9Age = New Global.System.Data.DataColumn("ChildName9Age", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName9Age)
+            Me.columnChildName10Age = New Global.System.Data.DataColumn("ChildName10Age", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildName10Age)
+            Me.columntblPhoto = New Global.System.Data.DataColumn("tblPhoto", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntblPhoto)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnEmployeeNumber}, true))
+            Me.columnEmployeeNumber.AllowDBNull = false
+            Me.columnEmployeeNumber.Unique = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblEmployeeRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblEmployeeRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent tblEmployeeRowChanged(Me, New tblEmployeeRowChangeEvent(CType(e.Row,tblEmployeeRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent tblEmployeeRowChanging(Me, New tblEmployeeRowChangeEvent(CType(e.Row,tblEmployeeRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent tblEmployeeRowDeleted(Me, New tblEmployeeRowChangeEvent(CType(e.Row,tblEmployeeRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent tblEmployeeRowDeleting(Me, New tblEmployeeRowChangeEvent(CType(e.Row,tblEmployeeRow), e.Action))
+        End Sub
+        
+    End Class
+    
+    Partial Public Class tblEmployeeRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblEmployee = CType(Me.Table,tblEmployeeDataTable)
+        End Sub
+    End Class
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblEmployeeRowChangeEventHandler(ByVal sender As Object, ByVal e As tblEmployeeRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class tblEmployeeRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As tblEmployeeRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As tblEmployeeRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As tblEmployeeRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
     End Class
     
 End Class
