@@ -6,6 +6,71 @@ Namespace EmployeeDataDataSetTableAdapters
     Partial Public Class tblEmployeeTableAdapter
         Inherits Global.System.ComponentModel.Component
         
+        Private _adapter As Global.MySqlConnector.MySqlDataAdapter
+        
+        Private _connection As Global.MySqlConnector.MySqlConnection
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private ReadOnly Property Adapter() As Global.MySqlConnector.MySqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend ReadOnly Property Connection() As Global.MySqlConnector.MySqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.MySqlConnector.MySqlDataAdapter()
+            Me._adapter.InsertCommand = New Global.MySqlConnector.MySqlCommand()
+            Me._adapter.InsertCommand.Connection = Me.Connection
+            Me._adapter.UpdateCommand = New Global.MySqlConnector.MySqlCommand()
+            Me._adapter.UpdateCommand.Connection = Me.Connection
+            'One placeholder a column in the table's order; the WHERE clause compares each original but tblPhoto.
+            Dim table As Global.ExportDatatoExcel.EmployeeDataDataSet.tblEmployeeDataTable = New Global.ExportDatatoExcel.EmployeeDataDataSet.tblEmployeeDataTable()
+            Dim names As Global.System.Collections.Generic.List(Of String) = New Global.System.Collections.Generic.List(Of String)()
+            Dim conditions As Global.System.Collections.Generic.List(Of String) = New Global.System.Collections.Generic.List(Of String)()
+            Dim originals As Global.System.Collections.Generic.List(Of Global.MySqlConnector.MySqlParameter) = New Global.System.Collections.Generic.List(Of Global.MySqlConnector.MySqlParameter)()
+            For Each column As Global.System.Data.DataColumn In table.Columns
+                Dim name As String = ("`" & column.ColumnName & "`")
+                names.Add(name)
+                Me._adapter.InsertCommand.Parameters.Add(New Global.MySqlConnector.MySqlParameter() With {.ParameterName = column.ColumnName})
+                Me._adapter.UpdateCommand.Parameters.Add(New Global.MySqlConnector.MySqlParameter() With {.ParameterName = column.ColumnName})
+                If (column Is table.PrimaryKey(0)) Then
+                    conditions.Add(("(" & name & " = ?)"))
+                    originals.Add(New Global.MySqlConnector.MySqlParameter() With {.ParameterName = ("Original_" & column.ColumnName)})
+                ElseIf (Not (column.DataType) Is GetType(Byte())) Then
+                    conditions.Add(("((? = 1 AND " & name & " IS NULL) OR (" & name & " = ?))"))
+                    originals.Add(New Global.MySqlConnector.MySqlParameter() With {.ParameterName = ("IsNull_" & column.ColumnName)})
+                    originals.Add(New Global.MySqlConnector.MySqlParameter() With {.ParameterName = ("Original_" & column.ColumnName)})
+                End If
+            Next
+            Me._adapter.InsertCommand.CommandText = ("INSERT INTO `tblEmployee` (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", Global.System.Linq.Enumerable.Repeat("?", names.Count)) & ")")
+            Me._adapter.UpdateCommand.CommandText = ("UPDATE `tblEmployee` SET " & String.Join(" = ?, ", names) & " = ? WHERE (" & String.Join(" AND ", conditions) & ")")
+            Me._adapter.UpdateCommand.Parameters.AddRange(originals.ToArray())
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.MySqlConnector.MySqlConnection()
+            Me._connection.ConnectionString = Global.ExportDatatoExcel.My.MySettings.Default.EmployeeDataConnectionString
+        End Sub
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
