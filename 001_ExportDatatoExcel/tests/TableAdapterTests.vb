@@ -42,7 +42,7 @@ Public Class TableAdapterTests
                 Select Case c.ColumnName
                     Case "EmployeeNumber" : Return "E-1"
                     Case "Department" : Return Nothing
-                    Case "BirthDate", "SecBirthdate" : Return New Date(1990, 5, 17)
+                    Case "BirthDate", "SecBirthdate" : Return New Date(1990, 5, 17, 8, 30, 0, 250)
                     Case "Age" : Return 36
                     Case "tblPhoto" : Return New Byte() {1, 2, CByte(tag.Length)}
                     Case Else : Return c.ColumnName & " " & tag
